@@ -26,8 +26,11 @@ Public Class Form5Tests
     ''' <summary>Answers the open dialog with a file name, or cancels it when there is none.</summary>
     Private Shared Sub Choose(f As Form5, file As String)
         Layout.ClickAnswering(f.Controls("Button2"), Sub(dialog)
-                                                         Dim button = If(file Is Nothing, "Cancel", "Open")
-                                                         If file IsNot Nothing Then dialog.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                                         Dim button = "Cancel"
+                                                         If file IsNot Nothing Then
+                                                             dialog.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                                             button = "Open"
+                                                         End If
                                                          dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = button).PerformClick()
                                                      End Sub)
     End Sub

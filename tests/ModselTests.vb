@@ -11,8 +11,12 @@ Public Class ModselTests
         Layout.Clear()
     End Sub
 
+    Private Shared Function Grid(f As MODSEL) As DataGridView
+        Return CType(f.Controls("DataGridView1"), DataGridView)
+    End Function
+
     Private Shared Function Rows(f As MODSEL) As IEnumerable(Of DataGridViewRow)
-        Return CType(f.Controls("DataGridView1"), DataGridView).Rows.Cast(Of DataGridViewRow)()
+        Return Grid(f).Rows.Cast(Of DataGridViewRow)()
     End Function
 
     Private Shared Function Mods(f As MODSEL) As IEnumerable(Of String)
@@ -24,7 +28,7 @@ Public Class ModselTests
     End Function
 
     Private Shared Function StyleItems(f As MODSEL) As IList
-        Return CType(CType(f.Controls("DataGridView1"), DataGridView).Columns("Column2"), DataGridViewComboBoxColumn).Items
+        Return CType(Grid(f).Columns("Column2"), DataGridViewComboBoxColumn).Items
     End Function
 
     Private Shared Sub Save(name As String, text As String)
