@@ -76,11 +76,11 @@ Partial Public Class Form5
             ' Only the first line holds the image path. An empty file gives Nothing, which fails
             ' File.Exists, so no image is set.
             Dim BkImg As String = shw.ReadLine()
+            shw.Close()
             If IO.File.Exists(BkImg) Then
                 ' Image.FromFile keeps the file open while the image is in use.
                 Me.BackgroundImage = Image.FromFile(BkImg)
             End If
-            shw.Close()
         End If
 
     End Sub
@@ -89,17 +89,20 @@ Partial Public Class Form5
         OpenFileDialog1.Filter = "JPG|*.jpg"
         OpenFileDialog1.ShowDialog()
         Dim BkImg As String = OpenFileDialog1.FileName
+        ' An empty or missing FileName fails both checks, so neither the settings nor the
+        ' background change. The image is loaded first, so a file that is no image never
+        ' reaches the settings.
+        If IO.File.Exists(BkImg) Then
+            Dim OldImg As Image = Me.BackgroundImage
+            Me.BackgroundImage = Image.FromFile(BkImg)
+            OldImg.Dispose()
+        End If
         If IO.File.Exists(BkImg) = True Then
             Dim shw As IO.StreamWriter
             ' StreamWriter overwrites the file, so only the latest path is kept.
             shw = New IO.StreamWriter(Application.StartupPath + "\TVConfig.ini")
             shw.WriteLine(BkImg)
             shw.Close()
-        End If
-        ' An empty or missing FileName fails both checks, so neither the settings nor the
-        ' background change.
-        If IO.File.Exists(BkImg) Then
-            Me.BackgroundImage = Image.FromFile(BkImg)
         End If
     End Sub
 

@@ -73,6 +73,13 @@ Public Class Form5Tests
             Choose(f, Jpg)
             Assert.Equal(Jpg, File.ReadAllLines(Ini).Single())
             Assert.Equal(New Size(7, 5), f.BackgroundImage.Size)
+            Dim bad = Path.Combine(Layout.Here, "bad.jpg")
+            File.WriteAllText(bad, "not an image")
+            Assert.ThrowsAny(Of Exception)(Sub() Choose(f, bad))
+            Assert.Equal(Jpg, File.ReadAllLines(Ini).Single())
+        End Using
+        Using again As New Form5()
+            Assert.Equal(New Size(7, 5), again.BackgroundImage.Size)
         End Using
     End Sub
 
