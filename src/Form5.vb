@@ -33,7 +33,7 @@ Partial Public Class Form5
             Case 2
                 ' Measured from the 512 midpoint: a cursor 600 px from the form's left edge shows
                 ' "X 88".
-                Label1.Text = "X " & Cursor.Position.X - Me.Left - (512.0)
+                Label1.Text = "X " & Cursor.Position.X - Me.Left - 512
             Case 3
                 ' Measured leftward from 1024: a cursor 1000 px from the left edge shows "X 24".
                 Label1.Text = "X " & 1024 - (Cursor.Position.X - Me.Left)
