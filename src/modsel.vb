@@ -12,8 +12,7 @@ Public Class MODSEL
     Private Sub elencoMod()
         DataGridView1.Rows.Clear()
         Dim fileInCartella() As String = IO.Directory.GetFiles(Application.StartupPath & "\..\..\rfm")
-        Dim cont As Short = 0
-        For Y As Short = cont To fileInCartella.Length - 1
+        For Y As Short = 0 To fileInCartella.Length - 1
             Dim info As New System.IO.FileInfo(fileInCartella(Y))
             Dim rfm As String = info.Name.Replace(".rfm", "")
             If info.Extension = ".rfm" Then
@@ -73,8 +72,6 @@ Public Class MODSEL
         For Y As Short = 0 To fileInCartella.Length - 1
             Dim info As New System.IO.FileInfo(fileInCartella(Y))
             Dim rfm As String = info.Name.Replace(".tv", "")
-            Dim row() As Object
-            row = {rfm, ""}
             ' Only default.tv is read here; per-mod files are read while listing mods.
             If rfm = "default" Then
                 Dim sr As New System.IO.StreamReader(info.FullName)
