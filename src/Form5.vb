@@ -89,15 +89,13 @@ Partial Public Class Form5
         OpenFileDialog1.Filter = "JPG|*.jpg"
         OpenFileDialog1.ShowDialog()
         Dim BkImg As String = OpenFileDialog1.FileName
-        ' An empty or missing FileName fails both checks, so neither the settings nor the
+        ' An empty or missing FileName fails the check, so neither the settings nor the
         ' background change. The image is loaded first, so a file that is no image never
         ' reaches the settings.
-        If IO.File.Exists(BkImg) Then
+        If IO.File.Exists(BkImg) = True Then
             Dim OldImg As Image = Me.BackgroundImage
             Me.BackgroundImage = Image.FromFile(BkImg)
             OldImg.Dispose()
-        End If
-        If IO.File.Exists(BkImg) = True Then
             Dim shw As IO.StreamWriter
             ' StreamWriter overwrites the file, so only the latest path is kept.
             shw = New IO.StreamWriter(Application.StartupPath + "\TVConfig.ini")
